@@ -1,0 +1,60 @@
+Partial Class FormMain
+   Inherits System.Windows.Forms.Form
+#Region "Windows フォーム デザイナで作成されたコード "
+   Public WithEvents _TimeProg_Name_6 As System.Windows.Forms.TextBox
+   Public WithEvents _TimeProg_Time_6 As System.Windows.Forms.TextBox
+   Public WithEvents _TimeProg_Name_5 As System.Windows.Forms.TextBox
+   Public WithEvents _TimeProg_Time_5 As System.Windows.Forms.TextBox
+   Public WithEvents _TimeProg_Name_4 As System.Windows.Forms.TextBox
+   Public WithEvents _TimeProg_Time_4 As System.Windows.Forms.TextBox
+   Public WithEvents _TimeProg_Name_3 As System.Windows.Forms.TextBox
+   Public WithEvents _TimeProg_Time_3 As System.Windows.Forms.TextBox
+   Public WithEvents _TimeProg_Name_2 As System.Windows.Forms.TextBox
+   Public WithEvents _TimeProg_Time_2 As System.Windows.Forms.TextBox
+   Public WithEvents _Com_Runnig_0 As System.Windows.Forms.Button
+   Public WithEvents Cmd_End As System.Windows.Forms.Button
+   Public WithEvents Cmd_ProgAll As System.Windows.Forms.Button
+   Public WithEvents PC_ID As System.Windows.Forms.ComboBox
+   Public WithEvents Timer2 As System.Windows.Forms.Timer
+   Public WithEvents Cmd_Link As System.Windows.Forms.Button
+   Public WithEvents _TimeProg_Time_1 As System.Windows.Forms.TextBox
+   Public WithEvents _TimeProg_Name_1 As System.Windows.Forms.TextBox
+   Public WithEvents Timer1 As System.Windows.Forms.Timer
+   Public WithEvents Com_OnOff As System.Windows.Forms.Button
+   Public WithEvents Text_Time As System.Windows.Forms.TextBox
+   Public WithEvents Cmd_Restart As System.Windows.Forms.Label
+   Public WithEvents Image3 As System.Windows.Forms.PictureBox
+   Public WithEvents Label_Version As System.Windows.Forms.Label
+   Public WithEvents Label1 As System.Windows.Forms.Label
+   Public WithEvents _Label7_5 As System.Windows.Forms.Label
+   Public WithEvents Image2 As System.Windows.Forms.PictureBox
+   Public WithEvents Image1 As System.Windows.Forms.PictureBox
+   Public WithEvents _CurrProg_14 As System.Windows.Forms.Label
+   Public WithEvents _CurrProg_13 As System.Windows.Forms.Label
+   Public WithEvents _CurrProg_12 As System.Windows.Forms.Label
+   Public WithEvents _CurrProg_11 As System.Windows.Forms.Label
+   Public WithEvents _CurrProg_10 As System.Windows.Forms.Label
+   Public WithEvents _CurrProg_9 As System.Windows.Forms.Label
+   Public WithEvents _CurrProg_8 As System.Windows.Forms.Label
+   Public WithEvents _CurrProg_7 As System.Windows.Forms.Label
+   Public WithEvents _CurrProg_6 As System.Windows.Forms.Label
+   Public WithEvents _CurrProg_5 As System.Windows.Forms.Label
+   Public WithEvents _CurrProg_4 As System.Windows.Forms.Label
+   Public WithEvents _CurrProg_3 As System.Windows.Forms.Label
+   Public WithEvents _CurrProg_2 As System.Windows.Forms.Label
+   Public WithEvents _CurrProg_1 As System.Windows.Forms.Label
+   Public WithEvents _Label2_6 As System.Windows.Forms.Label
+   Public WithEvents _Label2_5 As System.Windows.Forms.Label
+   Public WithEvents _Label7_0 As System.Windows.Forms.Label
+   Public WithEvents _Label6_43 As System.Windows.Forms.Label
+   Public WithEvents _Label7_4 As System.Windows.Forms.Label
+   Public WithEvents _Label7_2 As System.Windows.Forms.Label
+   Public WithEvents Com_Runnig As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
+   Public WithEvents CurrProg As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+   Public WithEvents Label2 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+   Public WithEvents Label6 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+   Public WithEvents Label7 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+   Public WithEvents TimeProg_Name As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+   Public WithEvents TimeProg_Time As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+#End Region
+End Class
