@@ -5,7 +5,6 @@ Partial Friend Class FormMain
 	Inherits System.Windows.Forms.Form
 	'データ全ての放送プログラム
 	'時間調整
-    Private Declare Function PlaySound Lib "winmm.dll" Alias "PlaySoundA" (ByVal lpszName As String, ByVal hModule As Integer, ByVal dwFlags As Integer) As Integer
     Private Sub Timer1_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer1.Tick
         Dim a As Integer
         Dim CueFolderName As String 'フォルダ名

@@ -128,6 +128,88 @@ Jump:
 
     End Function
 
+    Private Sub NextData()
+
+        Dim Row As Integer
+        Dim PageTop As Integer
+
+        '表示のクリアー
+        TimeProg_NameNow.Text = ""
+        TimeProg_TimeNow.Text = ""
+        For Row = 1 To 15
+            TimeProg_Time(Row).Text = ""
+            TimeProg_Name(Row).Text = ""
+        Next Row
+        For Row = 1 To 14
+            CurrProg(Row).Visible = False
+        Next Row
+        If ProgNum = 0 Then
+            Exit Sub
+        End If
+
+        '次のプログラム（現在時刻より後の最初のプログラム）
+        NextProg = 0
+        For Row = 1 To ProgNum
+            If CurrentProgram_Time(Row) > DateAdd("h", TimeAdj, TimeOfDay) Then
+                NextProg = Row
+                Exit For
+            End If
+        Next Row
+
+        If NextProg = 0 Then
+            TimeProg_NameNow.Text = "全ての放送が終了"
+            PageTop = ((ProgNum - 1) \ 15) * 15
+        Else
+            CurrentProgram_Time(0) = CurrentProgram_Time(NextProg)
+            CurrentProgram_Name(0) = CurrentProgram_Name(NextProg)
+            CurrentProgram_LineNum(0) = CurrentProgram_LineNum(NextProg)
+            TimeProg_TimeNow.Text = CurrentProgram_Time(0)
+            TimeProg_NameNow.Text = NameChange(CurrentProgram_Name(0))
+            PageTop = ((NextProg - 1) \ 15) * 15
+        End If
+
+        '放送予定（次のプログラムを含む15件）
+        For Row = 1 To 15
+            If PageTop + Row <= ProgNum Then
+                TimeProg_Time(Row).Text = CurrentProgram_Time(PageTop + Row)
+                TimeProg_Name(Row).Text = NameChange(CurrentProgram_Name(PageTop + Row))
+            End If
+            If Row <= 14 Then
+                CurrProg(Row).Visible = (PageTop + Row = NextProg)
+            End If
+        Next Row
+
+    End Sub
+
+    Private Sub Cmd_ProgAll_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Cmd_ProgAll.Click
+
+        '全ての放送予定表示（最後の20件まで送れるようにする）
+        Form_ProgAll.VScroll1.Value = 1
+        Form_ProgAll.VScroll1.Maximum = Math.Max(ProgNum - 19, 1) + Form_ProgAll.VScroll1.LargeChange - 1
+        Cmd_VScroll()
+        Form_ProgAll.Visible = True
+        Form_ProgAll.Activate()
+
+    End Sub
+
+    Public Function Cmd_VScroll() As Short
+
+        Dim Row As Integer
+        Dim ProgTop As Short = Form_ProgAll.VScroll1.Value
+
+        For Row = 1 To 20
+            If ProgTop + Row - 1 <= ProgNum Then
+                Form_ProgAll.TimeProg_Time(Row).Text = CurrentProgram_Time(ProgTop + Row - 1)
+                Form_ProgAll.TimeProg_Name(Row).Text = NameChange(CurrentProgram_Name(ProgTop + Row - 1))
+            Else
+                Form_ProgAll.TimeProg_Time(Row).Text = ""
+                Form_ProgAll.TimeProg_Name(Row).Text = ""
+            End If
+        Next Row
+        Cmd_VScroll = ProgTop
+
+    End Function
+
 
     Private Sub Label7_DoubleClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Label7.DoubleClick
 
