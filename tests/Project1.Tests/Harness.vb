@@ -157,3 +157,18 @@ Friend Module Site
     End Sub
 
 End Module
+
+Friend Module AdminFolder
+
+    ''' <summary>Chooses admin/sched.csv in Form_PCSetting (other-folder option) as the user does.</summary>
+    Sub ChooseAdminSchedule(ByVal Main As Global.Project1.FormMain)
+        Directory.CreateDirectory("admin")
+        If Not File.Exists("admin/sched.csv") Then WriteSchedule("admin/sched.csv", "")
+        Main.PCSet.PerformClick()
+        Program.Form_PCSetting.Op_ContFile(1).Checked = True
+        Program.Form_PCSetting.Text_FileName.Text = "admin/sched.csv"
+        Program.Form_PCSetting.Text_FileFolder.Text = "admin/"
+        Program.Form_PCSetting.Cmd_Close.PerformClick()
+    End Sub
+
+End Module
