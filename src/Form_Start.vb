@@ -411,7 +411,7 @@ ErrorHandler:
     Private Function IsInsideIniDir(ByVal target As String) As Boolean
         Try
             Dim basePath As String = GetFullPath(If(String.IsNullOrEmpty(IniDir), ".", IniDir))
-            If Not basePath.EndsWith(DirectorySeparatorChar.ToString()) AndAlso Not basePath.EndsWith("") Then
+            If Not basePath.EndsWith(DirectorySeparatorChar.ToString()) AndAlso Not basePath.EndsWith("\") Then
                 basePath &= DirectorySeparatorChar
             End If
             Return GetFullPath(target).StartsWith(basePath, StringComparison.OrdinalIgnoreCase)
