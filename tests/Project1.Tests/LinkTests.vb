@@ -19,6 +19,7 @@ Public Class LinkTests
                 Assert.Equal({CStr(CDate(At(600))), CStr(CDate(At(1000))), ""}, {Main.TimeProg_Time(1).Text, Main.TimeProg_Time(2).Text, Main.TimeProg_Time(3).Text})
                 Assert.Equal({"終了1分前", "移動開始"}, {Main.TimeProg_Name(1).Text, Main.TimeProg_Name(2).Text})
                 Assert.Equal("本日は予定通り", Main.Text_Memo.Text)
+                Assert.Equal(48.0F, Main.Text_Memo.Font.SizeInPoints)
                 Assert.True(File.Exists("c:\OSCE\update 2"))
                 Dim Log As String() = File.ReadAllLines(DayLog(2))
                 Assert.Equal("earlier line", Log(0))
@@ -34,6 +35,7 @@ Public Class LinkTests
                 WriteSchedule(Schedule, "", Cues(600, 1))
                 Link(Main, 1)
                 Assert.Equal("管理者からメッセージがある場合は、ここに表示されます", Main.Text_Memo.Text)
+                Assert.Equal(18.0F, Main.Text_Memo.Font.SizeInPoints)
             End Sub)
     End Sub
 
