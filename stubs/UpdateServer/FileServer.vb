@@ -40,7 +40,9 @@ Public Class FileServer
 
     Private Sub Answer(ByVal Stream As NetworkStream)
         Dim Reader As New StreamReader(Stream, Encoding.ASCII)
-        Dim Request As String() = Reader.ReadLine().Split(" "c)
+        Dim RequestLine As String = Reader.ReadLine()
+        If RequestLine Is Nothing Then Return
+        Dim Request As String() = RequestLine.Split(" "c)
         Do While Reader.ReadLine() <> ""
         Loop
         'a request through a proxy names the whole URL: keep its path alone
