@@ -40,8 +40,8 @@ Public Class Form_Start
         FormMain.Main_InitialSetup()
         FormMain.Visible = True
         FormMain.Focus()
-        Me.Visible = False
         Me.ShowInTaskbar = False
+        Me.Visible = False
     End Sub
 
     Private Sub Form_Start_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -181,8 +181,10 @@ Public Class Form_Start
             FormMain.Main_InitialSetup()
             FormMain.Visible = True
             FormMain.Focus()
-            Me.Visible = False
             Me.ShowInTaskbar = False
+            Me.Visible = False
+            'Load の終了後にもう一度隠す（Mono は Load の後でフォームを表示し直す）
+            Me.BeginInvoke(New Action(AddressOf Hide))
             Exit Sub
         End If
 
@@ -358,8 +360,8 @@ ErrorHandler:
                             FormMain.Main_InitialSetup()
                             FormMain.Visible = True
                             FormMain.Focus()
-                            Me.Visible = False
                             Me.ShowInTaskbar = False
+                            Me.Visible = False
 
                         End If
                     End If

@@ -89,6 +89,16 @@ Friend Module Harness
         Return Program.FormMain
     End Function
 
+    ''' <summary>
+    ''' Whether the form's window is mapped on the X display, as Mono's own record of the window
+    ''' says (Visible can be False while the window is still shown), once pending messages have run.
+    ''' </summary>
+    Function Mapped(ByVal Window As Form) As Boolean
+        Application.DoEvents()
+        Dim Hwnd As Type = GetType(Form).Assembly.GetType("System.Windows.Forms.Hwnd")
+        Return CBool(Hwnd.GetProperty("Mapped").GetValue(Hwnd.GetMethod("ObjectFromHandle").Invoke(Nothing, {Window.Handle})))
+    End Function
+
     ''' <summary>The time of day Seconds from now, as the schedule writes it.</summary>
     Function At(ByVal Seconds As Integer) As String
         Return Format(DateAdd("s", Seconds, TimeOfDay), "HH:mm:ss")

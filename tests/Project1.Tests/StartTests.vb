@@ -39,6 +39,8 @@ Public Class StartTests
         InNewFolder(
             Sub()
                 Dim Main = StartProgram()
+                Assert.False(Mapped(Program.Form_Start))
+                Assert.True(Mapped(Main))
                 Assert.Equal(Main.Label_Version.Text, Program.frmAbout.lblVersion.Text)
                 Assert.NotNull(Main.Image1.Image)
                 Assert.Equal("", Main.TimeProg_NameNow.Text)
@@ -62,6 +64,7 @@ Public Class StartTests
                 Next
                 Program.Form_Start.Cmd_StartInstall.PerformClick()
                 Assert.True(Program.FormMain.Visible)
+                Assert.False(Mapped(Program.Form_Start))
             End Sub)
     End Sub
 
