@@ -86,7 +86,7 @@ Partial Class Form_PCSetting
 		Me.Text_FileName.Name = "Text_FileName"
 		Me.Text_FileName.Size = New System.Drawing.Size(54, 15)
 		Me.Text_FileName.TabIndex = 13
-		Me.Text_FileName.Text = "Label7"
+		Me.Text_FileName.Text = "c:\OSCE\OSCE放送スケジュール.csv"
 		Me.Label6.AutoSize = True
 		Me.Label6.Location = New System.Drawing.Point(520, 174)
 		Me.Label6.Name = "Label6"

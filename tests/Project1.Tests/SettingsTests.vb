@@ -61,6 +61,23 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub UntouchedChoiceSavesDefaultScheduleAndNextStartLinksIt()
+        InNewFolder(
+            Sub()
+                Dim Main = StartProgram()
+                'プログラム終了 saves the settings before it ends the program
+                GetType(Global.Project1.FormMain).GetMethod("SaveSetting", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main, Nothing)
+                OnNewUiThread(
+                    Sub()
+                        Dim Restarted = StartProgram()
+                        WriteSchedule(Schedule, "", Cues(600, 1))
+                        Assert.Empty(Answering(DialogResult.OK, Sub() Link(Restarted, 1)))
+                        Assert.Equal("課題読み開始", Restarted.TimeProg_NameNow.Text)
+                    End Sub)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub NewUpdateFileReloadsScheduleOnce()
         InNewFolder(
             Sub()
