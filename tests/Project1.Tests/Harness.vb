@@ -115,6 +115,11 @@ Friend Module Harness
             Function(N) (N + 1) & "," & At(SecondsAndCue(2 * N)) & "," & SecondsAndCue(2 * N + 1) & ",,").ToArray()
     End Function
 
+    ''' <summary>The time of day that a cue row (from Cues) holds.</summary>
+    Function TimeOf(ByVal Row As String) As String
+        Return Row.Split(","c)(1)
+    End Function
+
     ''' <summary>Chooses the terminal and presses リンク開始.</summary>
     Sub Link(ByVal Main As Global.Project1.FormMain, ByVal Terminal As Integer)
         Main.PC_ID.SelectedIndex = Terminal - 1

@@ -7,16 +7,17 @@ Public Class LinkTests
             Sub()
                 Dim Main = StartProgram()
                 File.WriteAllLines(DayLog(2), {"earlier line"})
+                Dim First As String = At(600), Last As String = At(1000)
                 'terminal 2 reads columns 3 and 4; rows with no time, 00:00:00 or cue 0 are skipped
                 WriteSchedule(Schedule, """本日は予定通り""",
-                              "1," & At(600) & ",1," & At(600) & ",3",
+                              "1," & First & ",1," & First & ",3",
                               "2," & At(700) & ",1,,",
                               "3," & At(800) & ",1,00:00:00,4",
                               "4," & At(900) & ",1," & At(900) & ",0",
-                              "5," & At(1000) & ",1," & At(1000) & ",5")
+                              "5," & Last & ",1," & Last & ",5")
                 Link(Main, 2)
                 Assert.Equal("リンク停止", Main.Cmd_Link.Text)
-                Assert.Equal({CStr(CDate(At(600))), CStr(CDate(At(1000))), ""}, {Main.TimeProg_Time(1).Text, Main.TimeProg_Time(2).Text, Main.TimeProg_Time(3).Text})
+                Assert.Equal({CStr(CDate(First)), CStr(CDate(Last)), ""}, {Main.TimeProg_Time(1).Text, Main.TimeProg_Time(2).Text, Main.TimeProg_Time(3).Text})
                 Assert.Equal({"終了1分前", "移動開始"}, {Main.TimeProg_Name(1).Text, Main.TimeProg_Name(2).Text})
                 Assert.Equal("本日は予定通り", Main.Text_Memo.Text)
                 Assert.Equal(48.0F, Main.Text_Memo.Font.SizeInPoints)

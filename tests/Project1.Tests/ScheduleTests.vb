@@ -12,9 +12,10 @@ Public Class ScheduleTests
                 Assert.True(Main.CurrProg(1).Visible)
 
                 Main.Cmd_Link.PerformClick()
-                WriteSchedule(Schedule, "", Cues(-1200, 1, -600, 2, 600, 3, 1200, 4))
+                Dim Rows As String() = Cues(-1200, 1, -600, 2, 600, 3, 1200, 4)
+                WriteSchedule(Schedule, "", Rows)
                 Link(Main, 1)
-                Assert.Equal(CStr(CDate(At(600))), Main.TimeProg_TimeNow.Text)
+                Assert.Equal(CStr(CDate(TimeOf(Rows(2)))), Main.TimeProg_TimeNow.Text)
                 Assert.Equal("終了1分前", Main.TimeProg_NameNow.Text)
                 Assert.Equal({False, False, True, False}, {1, 2, 3, 4}.Select(Function(Row) Main.CurrProg(Row).Visible))
 
@@ -32,10 +33,11 @@ Public Class ScheduleTests
             Sub()
                 Dim Main = StartProgram()
                 '16 cues gone, the 17th to the 20th to come
-                WriteSchedule(Schedule, "", Cues(Enumerable.Range(1, 20).SelectMany(Function(N) {(N - 17) * 60 + 30, N}).ToArray()))
+                Dim Rows As String() = Cues(Enumerable.Range(1, 20).SelectMany(Function(N) {(N - 17) * 60 + 30, N}).ToArray())
+                WriteSchedule(Schedule, "", Rows)
                 Link(Main, 1)
                 Assert.Equal("放送17", Main.TimeProg_NameNow.Text)
-                Assert.Equal(CStr(CDate(At(-30))), Main.TimeProg_Time(1).Text)
+                Assert.Equal(CStr(CDate(TimeOf(Rows(15)))), Main.TimeProg_Time(1).Text)
                 Assert.Equal("放送20", Main.TimeProg_Name(5).Text)
                 Assert.Equal("", Main.TimeProg_Time(6).Text)
                 Assert.True(Main.CurrProg(2).Visible)
@@ -66,17 +68,18 @@ Public Class ScheduleTests
         InNewFolder(
             Sub()
                 Dim Main = StartProgram()
-                WriteSchedule(Schedule, "", Cues(Enumerable.Range(1, 25).SelectMany(Function(N) {600 + N * 60, N}).ToArray()))
+                Dim Rows As String() = Cues(Enumerable.Range(1, 25).SelectMany(Function(N) {600 + N * 60, N}).ToArray())
+                WriteSchedule(Schedule, "", Rows)
                 Link(Main, 1)
                 Main.Cmd_ProgAll.PerformClick()
                 Dim Whole = Program.Form_ProgAll
                 Assert.True(Whole.Visible)
-                Assert.Equal(CStr(CDate(At(660))), Whole.TimeProg_Time(1).Text)
+                Assert.Equal(CStr(CDate(TimeOf(Rows(0)))), Whole.TimeProg_Time(1).Text)
                 Assert.Equal("放送20", Whole.TimeProg_Name(20).Text)
                 Whole.VScroll1.Value = Whole.VScroll1.Maximum - Whole.VScroll1.LargeChange + 1
                 Assert.Equal(6S, Main.Cmd_VScroll())
                 Assert.Equal("放送25", Whole.TimeProg_Name(20).Text)
-                Assert.Equal(CStr(CDate(At(600 + 25 * 60))), Whole.TimeProg_Time(20).Text)
+                Assert.Equal(CStr(CDate(TimeOf(Rows(24)))), Whole.TimeProg_Time(20).Text)
                 Whole.Cmd_Close.PerformClick()
                 Assert.False(Whole.Visible)
             End Sub)
