@@ -1,3 +1,5 @@
+' Stand-in: a plain window for the user registration (ユーザー登録), which goes to the program's
+' author, a sign-in service that can't be had here. It enters no key: the trial check stays in force.
 Option Strict Off
 Option Explicit On
 Friend Class Form_User
