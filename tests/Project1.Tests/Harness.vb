@@ -99,6 +99,11 @@ Friend Module Harness
         Return CBool(Hwnd.GetProperty("Mapped").GetValue(Hwnd.GetMethod("ObjectFromHandle").Invoke(Nothing, {Window.Handle})))
     End Function
 
+    ''' <summary>Saves the settings as プログラム終了 does before it ends the program (SaveSetting is private).</summary>
+    Sub SaveSettingsAsOnExit(ByVal Main As Global.Project1.FormMain)
+        GetType(Global.Project1.FormMain).GetMethod("SaveSetting", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main, Nothing)
+    End Sub
+
     ''' <summary>The time of day Seconds from now, as the schedule writes it.</summary>
     Function At(ByVal Seconds As Integer) As String
         Return Format(DateAdd("s", Seconds, TimeOfDay), "HH:mm:ss")

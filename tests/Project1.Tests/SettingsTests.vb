@@ -46,7 +46,7 @@ Public Class SettingsTests
                 Dim Main = StartProgram()
                 ChooseAdminSchedule(Main)
                 Main.PC_ID.SelectedIndex = 2
-                GetType(Global.Project1.FormMain).GetMethod("SaveSetting", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main, Nothing)
+                SaveSettingsAsOnExit(Main)
                 Dim Saved As String() = File.ReadAllLines("c:\OSCE\設定\OSCE Program Setting.ini")
                 Assert.InRange(Date.ParseExact(Saved(1), "yyyy/MM/dd  HH:mm:ss", Nothing), Now.AddMinutes(-1), Now)
                 OnNewUiThread(
@@ -65,8 +65,7 @@ Public Class SettingsTests
         InNewFolder(
             Sub()
                 Dim Main = StartProgram()
-                'プログラム終了 saves the settings before it ends the program
-                GetType(Global.Project1.FormMain).GetMethod("SaveSetting", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main, Nothing)
+                SaveSettingsAsOnExit(Main)
                 OnNewUiThread(
                     Sub()
                         Dim Restarted = StartProgram()
