@@ -206,7 +206,7 @@ Startup_ErrorPrg:
         ErrorCode = "Webアクセスエラー"
 
         Dim WebBrowse As New WebClient
-        Dim VersionNextProg As Single = 0
+        Dim VersionNextProg As String = "0"
 
         WebBrowse.DownloadFile("http://www.osce-update.example/files/UpdateProgram.dat", "c:\OSCE\Check_ProgVersion.dat")
         WebBrowse.Dispose()
@@ -219,7 +219,7 @@ Startup_ErrorPrg:
 
         My.Computer.FileSystem.DeleteFile("c:\OSCE\Check_ProgVersion.dat")
 
-        If CSng(VersionNextProg) > CSng(My.Application.Info.Version.Major & "." & My.Application.Info.Version.Revision) Then
+        If New Version(VersionNextProg) > New Version(My.Application.Info.Version.Major & "." & My.Application.Info.Version.Revision) Then
 
             dumy = MsgBox("新しいバージョンのプログラムが公開されています。" & vbLf & vbCr & vbLf & vbCr & "更新することをお勧めします。" & vbLf & vbCr & vbLf & vbCr & "更新しますか？", MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2)
             If dumy = MsgBoxResult.Yes Then
@@ -244,9 +244,7 @@ Startup_ErrorPrg:
 
         Exit Sub
 Update_ErrorPrg:
-        If ErrorCode = "Webアクセスエラー" Then
-            Resume Next
-        ElseIf ErrorCode = "ソフトの更新エラー" Then
+        If ErrorCode = "Webアクセスエラー" Or ErrorCode = "ソフトの更新エラー" Then
             dumy = MsgBox("インターネットに接続できません。ダウンロードを中止します。" & vbLf & vbCr & vbLf & vbCr & "設定を確かめてください。", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "注意")
         End If
     End Sub

@@ -167,14 +167,18 @@ Partial Friend Class FormMain
         If Form_PCSetting.Op_ContFile(1).Checked = True And ConnectOK = True Then
             If ContFileName <> "c:\OSCE\OSCE放送スケジュール.csv" Then
                 FileOpen(1, ContFileName, OpenMode.Input, OpenAccess.Default, OpenShare.Default, -1)
-                FileOpen(2, "c:\OSCE\OSCE放送スケジュール.csv", OpenMode.Output, OpenAccess.Default, OpenShare.Default, -1)
-                For i = 1 To 100000
-                    If EOF(1) = True Then
-                        Exit For
-                    End If
-                    dumy = LineInput(1)
-                    PrintLine(2, dumy)
-                Next i
+                ' Only when the admin file opened (number 1 is taken) is the local copy rewritten;
+                ' otherwise the last copy is read again below.
+                If FreeFile() > 1 Then
+                    FileOpen(2, "c:\OSCE\OSCE放送スケジュール.csv", OpenMode.Output, OpenAccess.Default, OpenShare.Default, -1)
+                    For i = 1 To 100000
+                        If EOF(1) = True Then
+                            Exit For
+                        End If
+                        dumy = LineInput(1)
+                        PrintLine(2, dumy)
+                    Next i
+                End If
                 FileClose()
             End If
         End If
@@ -281,6 +285,7 @@ ErrorINCsv:
         Dim FileNameLog As String
         Dim OldFile As String
         Dim NowTime
+        Dim NextDone As Boolean
         On Error GoTo ErrorExit
         ErrorCode = "Logファイルの書き出し失敗" 'Logファイルの書き出しにエラー
         Text_Time.Text = DateAdd("h", TimeAdj, TimeOfDay) '現在時刻の表示
@@ -309,11 +314,12 @@ ErrorINCsv:
             ' Waits about one second while still processing window messages before moving to the
             ' next cue.
             NowTime = Timer
-            Do While Timer < NowTime + 1
+            Do While Timer < NowTime + 1 And Timer >= NowTime
                 System.Windows.Forms.Application.DoEvents()
             Loop
             Text_Time.Text = DateAdd("h", TimeAdj, TimeOfDay) '現在時刻の表示
             NextData()
+            NextDone = True
         Else
             dumy = ""
             If Text_Memo.Text <> "管理者からメッセージがある場合は、ここに表示されます" Then
@@ -331,15 +337,16 @@ ErrorINCsv:
             FileCopy(FileNameLog, OldFile)
         End If
         Exit Sub
-' NextData runs on failure as well, so a log error does not stop the schedule from advancing.
+' NextData runs on failure as well, so a log error does not stop the schedule from advancing;
+' not twice, though, when it ran before the failure: the second call would skip the next cue.
 ErrorExit:
         NowTime = Timer
-        Do While Timer < NowTime + 1
+        Do While Timer < NowTime + 1 And Timer >= NowTime
             System.Windows.Forms.Application.DoEvents()
             Text_Time.Text = DateAdd("h", TimeAdj, TimeOfDay) '現在時刻の表示
         Loop
         Error_Log(ErrorCode) 'エラーリプログ
-        NextData()
+        If Not NextDone Then NextData()
     End Sub
     Private Sub Error_Log(ByRef ErrorCode As Object)
         Dim Open_Error(1000) As String

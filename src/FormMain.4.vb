@@ -24,8 +24,8 @@ Partial Friend Class FormMain
             Exit Sub
         End If
         ' A missing file at the configured path is treated as a lost link. It falls into the Jump
-        ' handler below.
-        If My.Computer.FileSystem.FileExists(Form_PCSetting.Text_FileName.Text) = False Then
+        ' handler below, once: after that ConnectOK is False and the tick exits at the next check.
+        If ConnectOK = True AndAlso My.Computer.FileSystem.FileExists(Form_PCSetting.Text_FileName.Text) = False Then
             GoTo Jump
         End If
 
@@ -261,9 +261,9 @@ Jump:
         PrintLine(1, ShellName)
         FileClose(1)
         StartTime = Timer
-        ' Timer counts seconds, so this waits about 2 seconds while still handling window
-        ' messages.
-        Do While Timer < StartTime + 2
+        ' Timer counts seconds since midnight, so this waits about 2 seconds while still handling
+        ' window messages (less across midnight, where Timer starts again from 0).
+        Do While Timer < StartTime + 2 And Timer >= StartTime
             System.Windows.Forms.Application.DoEvents()
         Loop
         ' Shell returns without waiting, and End stops this program straight after.

@@ -136,23 +136,23 @@ Partial Friend Class FormMain
     ''' Returns milliseconds since Windows started. The count wraps to zero after 2^32 ms, about
     ''' 49.7 days, so elapsed times must allow for that.
     ''' </summary>
-    Private Declare Function timeGetTime Lib "winmm.dll" () As Long
+    Private Declare Function timeGetTime Lib "winmm.dll" () As Integer
     ''' <summary>
     ''' Blocks the calling thread. On the UI thread, the form does not repaint and its timers do not
     ''' fire until the call returns.
     ''' </summary>
-    Private Declare Sub Sleep Lib "kernel32" (ByVal dwMilliseconds As Long)
+    Private Declare Sub Sleep Lib "kernel32" (ByVal dwMilliseconds As Integer)
     ''' <summary>
     ''' Reads the key state even when this window does not have focus. The high bit of the result is
     ''' set while the key is held down.
     ''' </summary>
-    Public Declare Function GetAsyncKeyState Lib "User32.dll" (ByVal vKey As Long) As Long
-    Private Declare Function GetActiveWindow Lib "USER32" () As Long
+    Public Declare Function GetAsyncKeyState Lib "User32.dll" (ByVal vKey As Integer) As Short
+    Private Declare Function GetActiveWindow Lib "USER32" () As IntPtr
     ''' <summary>
     ''' The caller must pass a string already padded to at least cch characters. At most cch - 1
     ''' characters are copied, followed by a terminator.
     ''' </summary>
-    Private Declare Function GetWindowText Lib "USER32" Alias "GetWindowTextA" (ByVal hWnd As Long, ByVal lpString As String, ByVal cch As Long) As Long
+    Private Declare Function GetWindowText Lib "USER32" Alias "GetWindowTextA" (ByVal hWnd As IntPtr, ByVal lpString As String, ByVal cch As Integer) As Integer
     ''' <summary>
     ''' With bRevert False, this returns the window's own copy of the system menu for changes. With
     ''' True, the menu is reset to the default.

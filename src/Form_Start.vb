@@ -16,7 +16,7 @@ Public Class Form_Start
 
     Dim start As Double
 
-    Private Declare Function SystemParametersInfo Lib "user32" Alias "SystemParametersInfoA" (ByVal uAction As Long, ByVal uParam As Long, ByVal lpvParam As Object, ByVal fuWinIni As Long) As Long
+    Private Declare Function SystemParametersInfo Lib "user32" Alias "SystemParametersInfoA" (ByVal uAction As Integer, ByVal uParam As Integer, ByVal lpvParam As Object, ByVal fuWinIni As Integer) As Integer
     Private Const SPIF_SENDWININICHANGE = &H2
     Private Const SPIF_UPDATEINIFILE = &H1
     Private Const SPI_ICONHORIZONTALSPACING = 13
@@ -53,7 +53,7 @@ Public Class Form_Start
         If My.Computer.FileSystem.FileExists("c:\OSCE\設定\OSCE時間管理プログラム（端末用）New.exe") Then
             ' プログラムの上書き
             Me.Visible = False
-            My.Computer.FileSystem.MoveFile("c:\OSCE\OSCE時間管理プログラム（端末用）.exe", "c:\OSCE\設定\OSCE時間管理プログラム（端末用）-Old.exe")
+            My.Computer.FileSystem.MoveFile("c:\OSCE\OSCE時間管理プログラム（端末用）.exe", "c:\OSCE\設定\OSCE時間管理プログラム（端末用）-Old.exe", True)
             My.Computer.FileSystem.CopyFile("c:\OSCE\設定\OSCE時間管理プログラム（端末用）New.exe", "c:\OSCE\OSCE時間管理プログラム（端末用）.exe")
             My.Computer.FileSystem.DeleteFile("c:\OSCE\設定\OSCE時間管理プログラム（端末用）New.exe")
             dumy = Shell("c:\OSCE\OSCE時間管理プログラム（端末用）.exe", AppWinStyle.MinimizedNoFocus, False)
@@ -174,7 +174,7 @@ Public Class Form_Start
         'インストールの判断をする
         If FileExist Then
             start = DateAndTime.Timer
-            Do While DateAndTime.Timer < start + 3
+            Do While DateAndTime.Timer < start + 3 And DateAndTime.Timer >= start
                 Application.DoEvents()
                 Me.Focus()
             Loop
@@ -190,7 +190,7 @@ Public Class Form_Start
 
         If My.Computer.FileSystem.FileExists(IniDir & "設定\FileIndex.ini") And Not FileExist Then
             start = DateAndTime.Timer
-            Do While DateAndTime.Timer < start + 1
+            Do While DateAndTime.Timer < start + 1 And DateAndTime.Timer >= start
                 Application.DoEvents()
                 Me.Focus()
             Loop
@@ -200,7 +200,7 @@ Public Class Form_Start
             Cmd_StartInstall.Text = "使用許諾に同意して" & vbLf & vbCr & "ダウンロード開始（不足ファイルのみ）"
         Else
             start = DateAndTime.Timer
-            Do While DateAndTime.Timer < start + 2
+            Do While DateAndTime.Timer < start + 2 And DateAndTime.Timer >= start
                 Application.DoEvents()
                 Me.Focus()
             Loop
@@ -353,7 +353,7 @@ ErrorHandler:
                     Else
                         If Cmd_StartInstall.Text = "プログラムの起動" Then
                             start = DateAndTime.Timer
-                            Do While DateAndTime.Timer < start + 1
+                            Do While DateAndTime.Timer < start + 1 And DateAndTime.Timer >= start
                                 Application.DoEvents()
                                 Me.Focus()
                             Loop
@@ -384,21 +384,24 @@ ErrorHandler:
         On Error GoTo ErrorHandler
         Dim wc As WebClient = New WebClient()
         If Not DownloadOK Then
+            wc.Dispose()
             Exit Function
         End If
         Label_Now.Text = "ダウンロード中（ " & SaveFile & " ）（ " & Count & " / " & MaxCount & " ）"
         Me.Focus()
         start = DateAndTime.Timer
-        Do While DateAndTime.Timer < start + 1
+        Do While DateAndTime.Timer < start + 1 And DateAndTime.Timer >= start
             Application.DoEvents()
         Loop
         Me.Focus()
 
         If Not DownloadOK Then
+            wc.Dispose()
             Exit Function
         End If
 
         If Not IsInsideIniDir(IniDir & Folder & "\" & SaveFile) Then
+            wc.Dispose()
             Exit Function
         End If
 
@@ -407,6 +410,8 @@ ErrorHandler:
         Me.Focus()
         Exit Function
 ErrorHandler:
+        '失敗したファイルがあれば「ダウンロードを中断しました」と知らせる
+        DownloadOK = False
         Resume Next
     End Function
 

@@ -180,13 +180,13 @@ End Module
 
 Friend Module AdminFolder
 
-    ''' <summary>Chooses admin/sched.csv in Form_PCSetting (other-folder option) as the user does.</summary>
-    Sub ChooseAdminSchedule(ByVal Main As Global.Project1.FormMain)
+    ''' <summary>Chooses admin/sched.csv (or ScheduleFile) and the folder admin/ in Form_PCSetting (other-folder option) as the user does.</summary>
+    Sub ChooseAdminSchedule(ByVal Main As Global.Project1.FormMain, Optional ByVal ScheduleFile As String = "admin/sched.csv")
         Directory.CreateDirectory("admin")
-        If Not File.Exists("admin/sched.csv") Then WriteSchedule("admin/sched.csv", "")
+        If Not File.Exists(ScheduleFile) Then WriteSchedule(ScheduleFile, "")
         Main.PCSet.PerformClick()
         Program.Form_PCSetting.Op_ContFile(1).Checked = True
-        Program.Form_PCSetting.Text_FileName.Text = "admin/sched.csv"
+        Program.Form_PCSetting.Text_FileName.Text = ScheduleFile
         Program.Form_PCSetting.Text_FileFolder.Text = "admin/"
         Program.Form_PCSetting.Cmd_Close.PerformClick()
     End Sub

@@ -89,6 +89,23 @@ Public Class LinkTests
     End Sub
 
     <Fact>
+    Public Sub ForcedLinkKeepsTheLastScheduleWhenTheAdminFileCannotBeOpened()
+        InNewFolder(
+            Sub()
+                Dim Main = StartProgram()
+                ChooseAdminSchedule(Main)
+                WriteSchedule("admin/sched.csv", "", Cues(600, 1))
+                Link(Main, 1)
+                Main.Com_OnOff.PerformClick()
+                Dim Loaded As String() = File.ReadAllLines(Schedule)
+                File.Delete("admin/sched.csv")
+                Main.Cmd_Link.PerformClick()
+                Assert.Equal(Loaded, File.ReadAllLines(Schedule))
+                Assert.Equal("課題読み開始", Main.TimeProg_NameNow.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub BroadcastStartsAndStops()
         InNewFolder(
             Sub()

@@ -64,6 +64,24 @@ Public Class ScheduleTests
     End Sub
 
     <Fact>
+    Public Sub LogCopyFailingAfterACueSkipsNoCue()
+        InNewFolder(
+            Sub()
+                Dim Main = StartProgram()
+                'the schedule stays readable; the admin folder, where each log is copied, goes away
+                ChooseAdminSchedule(Main, "sched.csv")
+                Dim Rows As String() = Cues(3, 1, 5, 2, 600, 3)
+                WriteSchedule("sched.csv", "", Rows)
+                Link(Main, 1)
+                Main.Com_OnOff.PerformClick()
+                Directory.Delete("admin", True)
+                Dim Second As String = "4, " & CStr(CDate(TimeOf(Rows(1)))) & ", 2, 試験開始"
+                PumpUntil(Function() File.ReadAllLines(DayLog(1)).Contains(Second), 15)
+                Assert.Contains(Second, File.ReadAllLines(DayLog(1)))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub WholeScheduleWindowPagesToTheLastCue()
         InNewFolder(
             Sub()

@@ -87,6 +87,45 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub MissingFileTheServerLacksEndsAsInterrupted()
+        UseSite()
+        InNewFolder(
+            Sub()
+                InstallSoundFiles()
+                Dim Index As String() = File.ReadAllLines("c:\OSCE\設定\FileIndex.ini")
+                Index(42) = Index(42).Replace(",sound42.wav,", ",sound43.wav,")
+                File.WriteAllLines("c:\OSCE\設定\FileIndex.ini", Index)
+                File.Delete("c:\OSCE\音声データ\42.wav")
+                NewMachine()
+                Program.Form_Start.Show()
+                Program.Form_Start.Cmd_StartInstall.PerformClick()
+                Assert.Equal("ダウンロードを中断しました", Program.Form_Start.Label_Now.Text)
+                Assert.Equal("使用許諾に同意して" & vbLf & vbCr & "ダウンロード開始（不足ファイルのみ）", Program.Form_Start.Cmd_StartInstall.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SecondSelfUpdateReplacesTheProgram()
+        InNewFolder(
+            Sub()
+                'the first update's backup is still there
+                File.WriteAllText("c:\OSCE\設定\OSCE時間管理プログラム（端末用）-Old.exe", "first")
+                File.WriteAllText("c:\OSCE\OSCE時間管理プログラム（端末用）.exe", "second")
+                File.WriteAllText("c:\OSCE\設定\OSCE時間管理プログラム（端末用）New.exe", "third")
+                Dim Start As New Diagnostics.ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Project1.exe") & """") With {.UseShellExecute = False}
+                Using Started As Diagnostics.Process = Diagnostics.Process.Start(Start)
+                    'it deletes New.exe last; the placeholder cannot be started, so it goes on starting itself
+                    PumpUntil(Function() Not File.Exists("c:\OSCE\設定\OSCE時間管理プログラム（端末用）New.exe"), 30)
+                    Started.Kill()
+                    Started.WaitForExit()
+                End Using
+                Assert.Equal("third", File.ReadAllText("c:\OSCE\OSCE時間管理プログラム（端末用）.exe"))
+                Assert.Equal("second", File.ReadAllText("c:\OSCE\設定\OSCE時間管理プログラム（端末用）-Old.exe"))
+                Assert.False(File.Exists("c:\OSCE\設定\OSCE時間管理プログラム（端末用）New.exe"))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub UpdateCheckReportsLatestVersion()
         UseSite()
         InNewFolder(
@@ -95,6 +134,15 @@ Public Class StartTests
                 Dim Shown = Answering(DialogResult.OK, Sub() Main.アップデート確認ToolStripMenuItem.PerformClick())
                 Assert.Equal({"最新バージョンです"}, Shown)
                 Assert.False(File.Exists("c:\OSCE\Check_ProgVersion.dat"))
+                'the update server cannot be reached
+                Dim Site As Net.IWebProxy = Net.WebRequest.DefaultWebProxy
+                Net.WebRequest.DefaultWebProxy = New Net.WebProxy("127.0.0.1", 1)
+                Try
+                    Shown = Answering(DialogResult.OK, Sub() Main.アップデート確認ToolStripMenuItem.PerformClick())
+                Finally
+                    Net.WebRequest.DefaultWebProxy = Site
+                End Try
+                Assert.StartsWith("インターネットに接続できません", Shown.Single())
             End Sub)
     End Sub
 
