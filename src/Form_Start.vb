@@ -382,9 +382,7 @@ ErrorHandler:
     Function DownLoad(ByVal LoadFile As String, ByVal SaveFile As String, ByVal Folder As String, ByVal Count As Short, ByVal MaxCount As Short) As Short
         Dim start As Double
         On Error GoTo ErrorHandler
-        Dim wc As WebClient = New WebClient()
         If Not DownloadOK Then
-            wc.Dispose()
             Exit Function
         End If
         Label_Now.Text = "ダウンロード中（ " & SaveFile & " ）（ " & Count & " / " & MaxCount & " ）"
@@ -396,15 +394,14 @@ ErrorHandler:
         Me.Focus()
 
         If Not DownloadOK Then
-            wc.Dispose()
             Exit Function
         End If
 
         If Not IsInsideIniDir(IniDir & Folder & "\" & SaveFile) Then
-            wc.Dispose()
             Exit Function
         End If
 
+        Dim wc As WebClient = New WebClient()
         wc.DownloadFile(DownloadSite & LoadFile, IniDir & Folder & "\" & SaveFile)
         wc.Dispose()
         Me.Focus()
