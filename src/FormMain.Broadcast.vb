@@ -85,9 +85,9 @@ Partial Friend Class FormMain
                         End If
                     Next i
                     CueFolderName = "c:\OSCE\" & FileIndex(FileNum, 4) & "\" & FileIndex(FileNum, 2)
-                    ' Flag &H1 is SND_ASYNC, so the call returns at once and the timer keeps
-                    ' ticking while the sound plays.
-                    a = PlaySound(CueFolderName, 0, &H1)
+                    ' SND_ASYNC makes the call return at once, so the timer keeps ticking while
+                    ' the sound plays.
+                    a = PlaySound(CueFolderName, 0, SND_ASYNC)
                     Label3.Text = FileIndex(FileNum, 2)
                     ' RecLog(True) also advances to the next cue through NextData.
                     RecLog(True)
@@ -234,7 +234,7 @@ Partial Friend Class FormMain
             Text_Memo.Font = VB6.FontChangeSize(Text_Memo.Font, 18)
             Text_Memo.Text = "管理者からメッセージがある場合は、ここに表示されます"
         Else
-            Text_Memo.BackColor = System.Drawing.Color.FromArgb(CType(255, Integer), CType(255, Integer), CType(0, Integer))
+            Text_Memo.BackColor = System.Drawing.Color.FromArgb(255, 255, 0)
             Text_Memo.ForeColor = System.Drawing.Color.Black
             Text_Memo.Font = VB6.FontChangeSize(Text_Memo.Font, 48)
             ' Drops the first and last characters, the surrounding quotes.
@@ -270,11 +270,11 @@ Partial Friend Class FormMain
         Exit Sub
 ErrorINCsv:
         If Show_LinkError = True Then
-            temp = MsgBox("管理コンピューターに接続できません！！" & ChrW(10) & ChrW(13) & ChrW(10) & ChrW(13) & "管理コンピューターの設定を確認してください。", MsgBoxStyle.Critical, "問題発生")
+            temp = MsgBox("管理コンピューターに接続できません！！" & vbLf & vbCr & vbLf & vbCr & "管理コンピューターの設定を確認してください。", MsgBoxStyle.Critical, "問題発生")
             Cmd_Link.Text = "リンク開始"
             PC_ID.Enabled = True
         Else
-            Text_Memo.Font = VB6.FontChangeSize(Text_Memo.Font, CDec("20"))
+            Text_Memo.Font = VB6.FontChangeSize(Text_Memo.Font, 20)
             Text_Memo.ForeColor = System.Drawing.Color.Blue
             Text_Memo.Text = ErrorCode
             Error_Log(ErrorCode) 'エラーリプログ

@@ -60,7 +60,7 @@ Partial Friend Class FormMain
 Jump:
         ' The current memo text is kept in OriginalMessage before the warning replaces it.
         OriginalMessage = Text_Memo.Text
-        Text_Memo.Font = VB6.FontChangeSize(Text_Memo.Font, CDec("26"))
+        Text_Memo.Font = VB6.FontChangeSize(Text_Memo.Font, 26)
         Text_Memo.ForeColor = System.Drawing.Color.Blue
         Text_Memo.Text = "管理PCとの通信途絶。至急、管理者に連絡！"
         ' Clearing ConnectOK makes later ticks exit at the check above until something sets it
