@@ -5,9 +5,8 @@ Friend Class Form_ProgAll
 
     '［縦スクロールバーイベント］
     Private Sub VScroll1_Scroll(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.ScrollEventArgs) Handles VScroll1.Scroll
-        Dim Scroll_Value As Short
         ' Paging is done by the main form; no scroll position is passed from here.
-        Scroll_Value = My.Forms.FormMain.Cmd_VScroll()
+        My.Forms.FormMain.Cmd_VScroll()
     End Sub
 
     '［ 閉じるボタン ]

@@ -49,7 +49,6 @@ Public Class Form_Start
         ErrorCode = "プログラムのアップデートエラー"
 
         'プログラムの書き換え
-        dumy = My.Application.Info.Version.Revision
         If My.Computer.FileSystem.FileExists("c:\OSCE\設定\OSCE時間管理プログラム（端末用）New.exe") Then
             ' プログラムの上書き
             Me.Visible = False
