@@ -7,7 +7,7 @@ Partial Friend Class FormMain
 	'時間調整
     Private Sub Timer1_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer1.Tick
         Dim a As Integer
-        Dim CueFolderName As String 'フォルダ名
+        Dim CueSoundFile As String '音声ファイル名
         Dim FileNum As Integer
         Text_Time.Text = DateAdd("h", TimeAdj, TimeOfDay) '現在時刻の表示
         Label3.Text = ""
@@ -84,10 +84,10 @@ Partial Friend Class FormMain
                             Exit For
                         End If
                     Next i
-                    CueFolderName = "c:\OSCE\" & FileIndex(FileNum, 4) & "\" & FileIndex(FileNum, 2)
+                    CueSoundFile = "c:\OSCE\" & FileIndex(FileNum, 4) & "\" & FileIndex(FileNum, 2)
                     ' SND_ASYNC makes the call return at once, so the timer keeps ticking while
                     ' the sound plays.
-                    a = PlaySound(CueFolderName, 0, SND_ASYNC)
+                    a = PlaySound(CueSoundFile, 0, SND_ASYNC)
                     Label3.Text = FileIndex(FileNum, 2)
                     ' RecLog(True) also advances to the next cue through NextData.
                     RecLog(True)

@@ -37,27 +37,27 @@ Partial Friend Class FormMain
     Private Sub 時計の自動同期ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
                                                                             Handles 時計の自動同期ToolStripMenuItem1.Click
         On Error GoTo Error_Initial
-        Dim Tempo As New Process
+        Dim SyncBatch As New Process
         Dim Regkey1 As String = "HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\W32Time\TimeProviders\NtpClient"
         Dim Regkey2 As String = "SpecialPollInterval"
 
         If 時計の自動同期ToolStripMenuItem1.Checked = True Then
 
             dumy = Shell("c:\OSCE\設定\時計同期（同期間隔1週間：デフォルト）.bat", AppWinStyle.MinimizedFocus, False, -1)
-            Tempo.StartInfo.FileName = "c:\OSCE\設定\時計同期（同期間隔1週間：デフォルト）.bat"
-            Tempo.StartInfo.Verb = "RunAs"
-            Tempo.Start()
-            Tempo.WaitForExit()
-            Tempo.Close()
+            SyncBatch.StartInfo.FileName = "c:\OSCE\設定\時計同期（同期間隔1週間：デフォルト）.bat"
+            SyncBatch.StartInfo.Verb = "RunAs"
+            SyncBatch.Start()
+            SyncBatch.WaitForExit()
+            SyncBatch.Close()
             時計の自動同期ToolStripMenuItem1.Checked = False
 
         Else
             dumy = Shell("c:\OSCE\設定\時計同期（同期間隔10分間）.bat", AppWinStyle.MinimizedFocus, False, -1)
-            Tempo.StartInfo.FileName = "c:\OSCE\設定\時計同期（同期間隔10分間）.bat"
-            Tempo.StartInfo.Verb = "RunAs"
-            Tempo.Start()
-            Tempo.WaitForExit()
-            Tempo.Close()
+            SyncBatch.StartInfo.FileName = "c:\OSCE\設定\時計同期（同期間隔10分間）.bat"
+            SyncBatch.StartInfo.Verb = "RunAs"
+            SyncBatch.Start()
+            SyncBatch.WaitForExit()
+            SyncBatch.Close()
         End If
 
         If My.Computer.Registry.GetValue(Regkey1, Regkey2, Nothing) = "600" Then
@@ -72,13 +72,13 @@ Error_Initial:
     End Sub
 
     Function Main_InitialSetup() As Integer
-        Dim SaveBoolen As Boolean = False  '再起動のための設定（開始時刻が現在時刻と一致していたらRestart）
+        Dim ResumeBroadcast As Boolean = False  '再起動のための設定（開始時刻が現在時刻と一致していたらRestart）
 
         On Error GoTo Startup_ErrorPrg
 
         ConnectOK = True '初期リンク状態
 
-        SaveBoolen = False
+        ResumeBroadcast = False
 
         Timer4.Enabled = True
 
@@ -131,7 +131,7 @@ Error_Initial:
 
             Input(1, dumy)
             If dumy = "Restart" Then
-                SaveBoolen = True
+                ResumeBroadcast = True
             End If
 
 
@@ -139,7 +139,7 @@ Error_Initial:
 
         End If
 
-        If SaveBoolen = True Then
+        If ResumeBroadcast = True Then
             SaveSetting()
             Cmd_Link_Click(Cmd_Link, New System.EventArgs())
             Com_OnOff_Click(Com_OnOff, New System.EventArgs())
